@@ -27,7 +27,7 @@ Friend Module Main
             Main._arguments = iArguments
 
             ' Initial screen
-            Dim LInitialForm As NForms.Menu = New SelvoTra.NForms.Menu()
+            Dim LInitialForm As Menu = New SelvoTra.Menu()
 
             ' Show UI
             LInitialForm.Show()
