@@ -4,16 +4,11 @@ Imports Microsoft.WindowsCE.Forms
 ''' Job 9: the Device screen.
 ''' </summary>
 Public Class DeviceTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Program.Stop()
-    End Sub
+    Inherits ProgramTests
 
     <Fact>
     Public Sub DeviceShowsThePlatformAndTheOrientation()
-        Program.Click(Program.Start().wBtnMenuDevice)
-        Dim lDevice As NForms.Device = Program.Shown(Of NForms.Device)()
+        Dim lDevice As NForms.Device = Program.Open(Of NForms.Device)(Function(q) q.wBtnMenuDevice)
         Assert.Equal(SystemSettings.Platform.ToString(), lDevice.wLblInfoPlatformValue.Text)
         Assert.Equal(SystemSettings.ScreenOrientation.ToString(), lDevice.wLblInfoOrientationValue.Text)
     End Sub

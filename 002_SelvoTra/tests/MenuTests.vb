@@ -4,16 +4,12 @@ Imports System.Reflection
 ''' Jobs 1 to 4: the start, its arguments, the menu and Exit.
 ''' </summary>
 Public Class MenuTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Program.Stop()
-    End Sub
+    Inherits ProgramTests
 
     <Fact>
     Public Sub StartShowsTheMenuWithTheVersionInItsTitle()
         ' The program starts from its own folder, where the domain's name is the file of the exe.
-        Dim lFolder As String = IO.Directory.CreateDirectory(IO.Path.Combine(Program.Temp, "exe")).FullName
+        Dim lFolder As String = IO.Directory.CreateDirectory(IO.Path.Combine(Temp, "exe")).FullName
         IO.File.Copy(GetType(Menu).Assembly.Location, IO.Path.Combine(lFolder, AppDomain.CurrentDomain.FriendlyName))
         Dim lCurrent As String = Environment.CurrentDirectory
         Environment.CurrentDirectory = lFolder

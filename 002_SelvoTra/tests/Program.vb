@@ -5,20 +5,16 @@ Imports System.Threading
 
 ''' <summary>
 ''' Runs the program as its start does, through Main.g, on one UI thread that every test shares
-''' (the forms that NTools.Form keeps live on it), with Mono's registry and the stand-in's locale
-''' in a temporary folder. Tests act on the forms through Invoke and answer the message boxes.
+''' (the forms that NTools.Form keeps live on it). Tests act on the forms through Invoke and
+''' answer the message boxes.
 ''' </summary>
 Friend Module Program
 
-    Public ReadOnly Temp As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "SelvoTra.Tests." & Guid.NewGuid().ToString("N"))).FullName
     Private ReadOnly _invoker As Control
     Private _run As ManualResetEventSlim
+    Private _click As IAsyncResult
 
     Sub New()
-        Dim lStores As Type = GetType(Microsoft.Win32.Registry).Assembly.GetType("Microsoft.Win32.KeyHandler")
-        lStores.GetField("user_store", BindingFlags.Static Or BindingFlags.NonPublic).SetValue(Nothing, IO.Path.Combine(Temp, "user"))
-        lStores.GetField("machine_store", BindingFlags.Static Or BindingFlags.NonPublic).SetValue(Nothing, IO.Path.Combine(Temp, "machine"))
-        Environment.SetEnvironmentVariable("COREDLL_LCID_FILE", IO.Path.Combine(Temp, "lcid"))
         ' The UI thread gets only locals: a field would wait for this type's initializer.
         Dim lInvoker As New Control()
         Dim lThread As New Thread(Sub()
@@ -48,10 +44,18 @@ Friend Module Program
     End Function
 
     ''' <summary>
+    ''' Starts the program and opens the screen through the menu's button for it.
+    ''' </summary>
+    Public Function Open(Of GForm As Form)(ByVal iButton As Func(Of Menu, Button)) As GForm
+        Click(iButton(Start()))
+        Return Shown(Of GForm)()
+    End Function
+
+    ''' <summary>
     ''' True once Main.g has returned.
     ''' </summary>
     Public Function Ended() As Boolean
-        Return _run.Wait(10000)
+        Return _run Is Nothing OrElse _run.Wait(10000)
     End Function
 
     ''' <summary>
@@ -79,7 +83,7 @@ Friend Module Program
     ''' Clicks without waiting, as a click may open a message box that waits for its answer.
     ''' </summary>
     Public Sub Click(ByVal iButton As Button)
-        _invoker.BeginInvoke(New Action(AddressOf iButton.PerformClick))
+        _click = _invoker.BeginInvoke(New Action(AddressOf iButton.PerformClick))
     End Sub
 
     ''' <summary>
@@ -106,28 +110,53 @@ Friend Module Program
     End Function
 
     ''' <summary>
-    ''' The open message box (under Mono a form of its own), or Nothing.
+    ''' The message box on the screen (under Mono a form of its own), or Nothing.
     ''' </summary>
-    Private Function Box() As Form
-        Return Invoke(Function() Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(q) q.GetType().Name = "MessageBoxForm"))
+    Public Function Box() As Form
+        Return Invoke(Function() Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(q) q.Visible AndAlso q.GetType().Name = "MessageBoxForm"))
     End Function
 
     ''' <summary>
     ''' Waits for a message box, presses its button of that text (its last button for "") and gives
-    ''' the message that it showed.
+    ''' the message that it showed, once the click has ended or the next message box is there.
     ''' </summary>
     Public Function Answer(ByVal iButton As String) As String
-        Dim lBox As Form = Nothing
         Until(Function() Box() IsNot Nothing, "a message box")
-        lBox = Box()
+        Dim lBox As Form = Box()
         Dim lText As String = CStr(lBox.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(lBox))
         Invoke(Sub()
-                   Dim lButtons = lBox.Controls.OfType(Of Button)().ToList()
-                   Dim lButton As Button = If(iButton = "", lButtons.Last(), lButtons.First(Function(q) q.Text.Replace("&", "") = iButton))
-                   lButton.PerformClick()
+                   Dim lButtons As List(Of Button) = lBox.Controls.OfType(Of Button)().ToList()
+                   lButtons.Find(Function(q) iButton = "" AndAlso q Is lButtons.Last() OrElse q.Text.Replace("&", "") = iButton).PerformClick()
                End Sub)
-        Until(Function() lBox.IsDisposed OrElse Not lBox.Visible, "the message box to close")
+        Until(Function()
+                  Dim lNext As Form = Box()
+                  Return If(lNext Is Nothing, _click.IsCompleted, lNext IsNot lBox)
+              End Function, "the answer to be taken")
         Return lText
     End Function
 
 End Module
+
+''' <summary>
+''' Base of the test classes: Mono's registry and the coredll stand-in's locale lie in a temporary
+''' folder, so that no test touches the user's own, and each test ends the program it started.
+''' </summary>
+Public MustInherit Class ProgramTests
+    Implements IDisposable
+
+    Public Shared ReadOnly Temp As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "SelvoTra.Tests." & Guid.NewGuid().ToString("N"))).FullName
+    Public Shared ReadOnly LocaleFile As String = IO.Path.Combine(Temp, "lcid")
+
+    Shared Sub New()
+        Dim lStores As Type = GetType(Microsoft.Win32.Registry).Assembly.GetType("Microsoft.Win32.KeyHandler")
+        lStores.GetField("user_store", BindingFlags.Static Or BindingFlags.NonPublic).SetValue(Nothing, IO.Path.Combine(Temp, "user"))
+        lStores.GetField("machine_store", BindingFlags.Static Or BindingFlags.NonPublic).SetValue(Nothing, IO.Path.Combine(Temp, "machine"))
+        Environment.SetEnvironmentVariable("COREDLL_LCID_FILE", LocaleFile)
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() IO.Directory.Delete(Temp, True)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Program.Stop()
+    End Sub
+
+End Class

@@ -98,8 +98,11 @@ Public Class ProcessInfo
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The process name: toolhelp's file name of the process, without a folder.
+    ''' </summary>
     Public Overrides Function ToString() As String
-        Return System.IO.Path.GetFileName(FullPath)
+        Return FullPath
     End Function
 
 End Class
