@@ -99,7 +99,7 @@ Public Class ProcessInfo
     End Sub
 
     ''' <summary>
-    ''' The process name: toolhelp's file name of the process, without a folder.
+    ''' The process name, as toolhelp's entry gives it.
     ''' </summary>
     Public Overrides Function ToString() As String
         Return FullPath
