@@ -16,11 +16,21 @@ Public Class LanguageTests
     End Sub
 
     <Fact>
-    Public Sub SaveWithoutASelectionSaysSo()
+    Public Sub SaveWithoutASelectionOrALocaleKeptSaysSo()
         Dim lScreen As NForms.Language = Program.Open(Of NForms.Language)(Function(q) q.wBtnMenuLanguage)
         Program.Invoke(Sub() lScreen.wLstLanguageValue.SelectedIndex = -1)
         Program.Click(lScreen.wBtnNavigationSave)
         Assert.Equal("No item selected", Program.Answer("OK"))
+
+        ' SetUserDefaultLCID answers False: the stand-in can't keep the locale.
+        Program.Invoke(Sub() lScreen.wLstLanguageValue.SelectedIndex = 0)
+        Environment.SetEnvironmentVariable("COREDLL_LCID_FILE", IO.Path.Combine(Temp, "missing", "lcid"))
+        Try
+            Program.Click(lScreen.wBtnNavigationSave)
+            Assert.Equal("Failed to set language", Program.Answer("OK"))
+        Finally
+            Environment.SetEnvironmentVariable("COREDLL_LCID_FILE", LocaleFile)
+        End Try
     End Sub
 
 End Class

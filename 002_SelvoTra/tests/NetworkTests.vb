@@ -42,11 +42,14 @@ Public Class NetworkTests
     End Sub
 
     <Fact>
-    Public Sub WithoutTheKeyTheDriverIsNotSet()
+    Public Sub WithoutTheValueOrTheKeyTheDriverIsNotSet()
         Registry.LocalMachine.DeleteSubKeyTree(_key, False)
+        Registry.LocalMachine.CreateSubKey(_key).Close()
         Dim lScreen As NForms.Network = Program.Open(Of NForms.Network)(Function(q) q.wBtnMenuNetwork)
         Assert.True(lScreen.wBtnInfoUsbSerial.Enabled)
         Assert.True(lScreen.wBtnInfoUsbRndis.Enabled)
+
+        Registry.LocalMachine.DeleteSubKeyTree(_key)
         Program.Click(lScreen.wBtnInfoUsbSerial)
         Assert.Equal("Failed to set USB to SERIAL_CLASS.", Program.Answer("OK"))
         Program.Answer("OK")

@@ -77,10 +77,13 @@ Public Class Language
                 ' The LCID goes straight to the native call, and the form keeps no copy of the
                 ' choice. Reopening the form shows whatever GetUserDefaultLCID reports at that
                 ' time.
-                SetUserDefaultLCID(lLanguage.LCID)
-                ' Uses the chosen entry's Name, so the message repeats the same label the user
-                ' picked in the list.
-                MsgBox("Language is set to '" & lLanguage.Name & "'.", MsgBoxStyle.Information)
+                If SetUserDefaultLCID(lLanguage.LCID) Then
+                    ' Uses the chosen entry's Name, so the message repeats the same label the user
+                    ' picked in the list.
+                    MsgBox("Language is set to '" & lLanguage.Name & "'.", MsgBoxStyle.Information)
+                Else
+                    MsgBox("Failed to set language", MsgBoxStyle.Critical)
+                End If
             End If
         Catch lEx As Exception
             ' Every exception raised in the block lands here, including a binding failure of the

@@ -106,10 +106,11 @@ Partial Public Class Network
 
         Dim lResult As String = Nothing
         Try
-            ' The key is opened read-only. A missing key or value, or any other exception, gives
-            ' "Failed".
+            ' The key is opened read-only and closed after the read. A missing key or value, or any
+            ' other exception, gives "Failed".
             Dim lRegistry As RegistryKey = Registry.LocalMachine.OpenSubKey("Drivers\USB\FunctionDrivers", False)
-            lResult = CType(lRegistry.GetValue("DefaultClientDriver"), String)
+            lResult = CType(lRegistry.GetValue("DefaultClientDriver", "Failed"), String)
+            lRegistry.Close()
         Catch iException As Exception
             lResult = "Failed"
         End Try
