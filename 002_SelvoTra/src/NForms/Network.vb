@@ -16,8 +16,8 @@ Partial Public Class Network
 
     Private Sub hOnInfoUsbSerial(ByVal iSender As Object, ByVal iEventArgs As EventArgs) Handles wBtnInfoUsbSerial.Click
         ' The button is disabled before the registry write so it cannot be clicked a second time.
-        ' mSetUSB catches its own errors and shows its own message, so this Catch only handles
-        ' exceptions raised by mUpdateInfo or the message box.
+        ' mSetUSB shows its own message for a failed write and throws it on, so this Catch skips
+        ' the cradle instructions and enables the button again.
         wBtnInfoUsbSerial.Enabled = False
         Try
             mSetUSB("SERIAL_CLASS")
@@ -122,7 +122,7 @@ Partial Public Class Network
             Dim lRegistry As RegistryKey = Registry.LocalMachine.OpenSubKey("Drivers\USB\FunctionDrivers", True)
             ' The stored spelling is fixed whatever case the caller uses, so "serial_class" and
             ' "SERIAL_CLASS" both write "Serial_Class". Unknown values throw into the local Catch,
-            ' so callers never see an exception from this method.
+            ' which shows the failure and throws it on to the caller.
             Select Case iValue.ToLower
                 Case "serial_class"
                     lRegistry.SetValue("DefaultClientDriver", "Serial_Class")
@@ -131,8 +131,10 @@ Partial Public Class Network
                 Case Else
                     Throw New Exception("USB type not supported")
             End Select
+            lRegistry.Close()
         Catch iException As Exception
             MsgBox("Failed to set USB to " & iValue & ".", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Failed")
+            Throw
         End Try
     End Sub
 #End Region

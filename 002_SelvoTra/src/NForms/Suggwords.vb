@@ -44,7 +44,8 @@ Public Class Suggwords
         Try
             ' Opened writable so that mSetValue can write through the same key. If the key is
             ' missing, this gives Nothing, and later reads and writes fail inside their own Try
-            ' blocks.
+            ' blocks. The key of an earlier call is closed first.
+            If _registryHKCUControlPanelSip IsNot Nothing Then _registryHKCUControlPanelSip.Close()
             _registryHKCUControlPanelSip = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("ControlPanel\Sip", True)
         Catch ex As Exception
             MsgBox("Failed loading registry 'ControlPanel\Sip'.", MsgBoxStyle.Critical)
@@ -90,7 +91,7 @@ Public Class Suggwords
     End Function
 
     ''' <summary>
-    ''' Shared by the read and write methods and replaced on every mInitValues call.
+    ''' Shared by the read and write methods, and closed and replaced on every mInitValues call.
     ''' </summary>
     Private _registryHKCUControlPanelSip As Microsoft.Win32.RegistryKey 'HKEY_CURRENT_USER\ControlPanel\Sip
 End Class
