@@ -24,7 +24,7 @@ Public Class Menu
         ' The flag is set before the init calls, so a reactivation caused by mInitArguments
         ' opening another form cannot run initialization again.
         Me._initialized = True
-        Me.mInitVesion()
+        Me.mInitVersion()
         Me.mInitArguments()
     End Sub
 
@@ -62,7 +62,7 @@ Public Class Menu
 #End Region
 
 #Region "Methods"
-    Private Sub mInitVesion()
+    Private Sub mInitVersion()
         Try
             Dim vAppName As String = AppDomain.CurrentDomain.FriendlyName
             ' Under the Visual Studio hosting process the domain name carries a ".vshost.exe"

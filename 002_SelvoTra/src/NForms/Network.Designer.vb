@@ -34,7 +34,7 @@ Partial Class Network
         Me.wPnlInfoState = New System.Windows.Forms.Panel
         Me.wLblInfoStateValue = New System.Windows.Forms.Label
         Me.wLblInfoStateTitle = New System.Windows.Forms.Label
-        Me.wBtnNavigationRrefresh = New System.Windows.Forms.Button
+        Me.wBtnNavigationRefresh = New System.Windows.Forms.Button
         Me.Panel3 = New System.Windows.Forms.Panel
         Me.wPnlInfoHostname.SuspendLayout()
         Me.wPnlInfoIPAddress.SuspendLayout()
@@ -169,15 +169,15 @@ Partial Class Network
         Me.wLblInfoStateTitle.Size = New System.Drawing.Size(100, 20)
         Me.wLblInfoStateTitle.Text = "State:"
         '
-        'wBtnNavigationRrefresh
+        'wBtnNavigationRefresh
         '
-        Me.wBtnNavigationRrefresh.BackColor = System.Drawing.Color.FromArgb(CType(CType(200, Byte), Integer), CType(CType(214, Byte), Integer), CType(CType(230, Byte), Integer))
-        Me.wBtnNavigationRrefresh.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.wBtnNavigationRrefresh.Location = New System.Drawing.Point(0, 267)
-        Me.wBtnNavigationRrefresh.Name = "wBtnNavigationRrefresh"
-        Me.wBtnNavigationRrefresh.Size = New System.Drawing.Size(240, 24)
-        Me.wBtnNavigationRrefresh.TabIndex = 15
-        Me.wBtnNavigationRrefresh.Text = "Refresh"
+        Me.wBtnNavigationRefresh.BackColor = System.Drawing.Color.FromArgb(CType(CType(200, Byte), Integer), CType(CType(214, Byte), Integer), CType(CType(230, Byte), Integer))
+        Me.wBtnNavigationRefresh.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.wBtnNavigationRefresh.Location = New System.Drawing.Point(0, 267)
+        Me.wBtnNavigationRefresh.Name = "wBtnNavigationRefresh"
+        Me.wBtnNavigationRefresh.Size = New System.Drawing.Size(240, 24)
+        Me.wBtnNavigationRefresh.TabIndex = 15
+        Me.wBtnNavigationRefresh.Text = "Refresh"
         '
         'Panel3
         '
@@ -193,7 +193,7 @@ Partial Class Network
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(240, 320)
-        Me.Controls.Add(Me.wBtnNavigationRrefresh)
+        Me.Controls.Add(Me.wBtnNavigationRefresh)
         Me.Controls.Add(Me.Panel3)
         Me.Controls.Add(Me.wPnlInfoState)
         Me.Controls.Add(Me.wPnlInfoHostname)
@@ -210,7 +210,7 @@ Partial Class Network
         Me.Controls.SetChildIndex(Me.wPnlInfoHostname, 0)
         Me.Controls.SetChildIndex(Me.wPnlInfoState, 0)
         Me.Controls.SetChildIndex(Me.Panel3, 0)
-        Me.Controls.SetChildIndex(Me.wBtnNavigationRrefresh, 0)
+        Me.Controls.SetChildIndex(Me.wBtnNavigationRefresh, 0)
         Me.wPnlInfoHostname.ResumeLayout(False)
         Me.wPnlInfoIPAddress.ResumeLayout(False)
         Me.Panel1.ResumeLayout(False)
@@ -232,7 +232,7 @@ Partial Class Network
     Friend WithEvents wPnlInfoState As System.Windows.Forms.Panel
     Friend WithEvents wLblInfoStateValue As System.Windows.Forms.Label
     Friend WithEvents wLblInfoStateTitle As System.Windows.Forms.Label
-    Friend WithEvents wBtnNavigationRrefresh As System.Windows.Forms.Button
+    Friend WithEvents wBtnNavigationRefresh As System.Windows.Forms.Button
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
 End Class
 End Namespace

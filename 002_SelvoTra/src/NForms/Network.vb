@@ -42,7 +42,7 @@ Partial Public Class Network
         End Try
     End Sub
 
-    Private Sub hOnNavigationRefresh(ByVal iSender As Object, ByVal iEventArgs As EventArgs) Handles wBtnNavigationRrefresh.Click
+    Private Sub hOnNavigationRefresh(ByVal iSender As Object, ByVal iEventArgs As EventArgs) Handles wBtnNavigationRefresh.Click
         mUpdateInfo()
     End Sub
 

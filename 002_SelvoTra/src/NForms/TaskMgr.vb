@@ -15,7 +15,7 @@ Public Class TaskMgr
 
     End Sub
 
-    Private Sub hOnNavigateRrefresh(ByVal iSender As System.Object, ByVal iEventArgs As System.EventArgs) Handles wBtnNavigateRefresh.Click
+    Private Sub hOnNavigateRefresh(ByVal iSender As System.Object, ByVal iEventArgs As System.EventArgs) Handles wBtnNavigateRefresh.Click
 
         ' ↓
 
