@@ -27,12 +27,12 @@ Friend Module Main
             Main._arguments = iArguments
 
             ' Initial screen
-            Dim LInitialForm As Menu = New SelvoTra.Menu()
+            Dim lInitialForm As Menu = New SelvoTra.Menu()
 
             ' Show UI
-            LInitialForm.Show()
+            lInitialForm.Show()
 
-            While ((Not LInitialForm Is Nothing) AndAlso ((Not LInitialForm.IsDisposed) AndAlso Not LInitialForm.pClosed))
+            While ((Not lInitialForm Is Nothing) AndAlso ((Not lInitialForm.IsDisposed) AndAlso Not lInitialForm.pClosed))
 
                 System.Threading.Thread.Sleep(100)
                 Application.DoEvents()

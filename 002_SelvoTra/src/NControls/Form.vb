@@ -48,10 +48,10 @@ Public Class Form
         ' Clearing the flag before hiding makes the next return to this screen raise OnShown
         ' again.
         _shown = False
-        Dim contact As Form = NTools.Form.mGet(Of GType)()
-        contact.Show()
+        Dim lForm As Form = NTools.Form.mGet(Of GType)()
+        lForm.Show()
         Me.Hide()
-        contact.Focus()
+        lForm.Focus()
     End Sub
 
 End Class

@@ -21,14 +21,14 @@ Partial Class Device
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.wBtnBack = New System.Windows.Forms.Button
-        Me.wPnlInfoIPAddress = New System.Windows.Forms.Panel
+        Me.wPnlInfoPlatform = New System.Windows.Forms.Panel
         Me.wLblInfoPlatformValue = New System.Windows.Forms.Label
         Me.wLblInfoPlatformTitle = New System.Windows.Forms.Label
         Me.wLblInfoTitle = New System.Windows.Forms.Label
         Me.wPnlInfoOrientation = New System.Windows.Forms.Panel
         Me.wLblInfoOrientationValue = New System.Windows.Forms.Label
         Me.wLblInfoOrientationTitle = New System.Windows.Forms.Label
-        Me.wPnlInfoIPAddress.SuspendLayout()
+        Me.wPnlInfoPlatform.SuspendLayout()
         Me.wPnlInfoOrientation.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -42,15 +42,15 @@ Partial Class Device
         Me.wBtnBack.TabIndex = 12
         Me.wBtnBack.Text = "< Back"
         '
-        'wPnlInfoIPAddress
+        'wPnlInfoPlatform
         '
-        Me.wPnlInfoIPAddress.BackColor = System.Drawing.Color.White
-        Me.wPnlInfoIPAddress.Controls.Add(Me.wLblInfoPlatformValue)
-        Me.wPnlInfoIPAddress.Controls.Add(Me.wLblInfoPlatformTitle)
-        Me.wPnlInfoIPAddress.Dock = System.Windows.Forms.DockStyle.Top
-        Me.wPnlInfoIPAddress.Location = New System.Drawing.Point(0, 100)
-        Me.wPnlInfoIPAddress.Name = "wPnlInfoIPAddress"
-        Me.wPnlInfoIPAddress.Size = New System.Drawing.Size(240, 20)
+        Me.wPnlInfoPlatform.BackColor = System.Drawing.Color.White
+        Me.wPnlInfoPlatform.Controls.Add(Me.wLblInfoPlatformValue)
+        Me.wPnlInfoPlatform.Controls.Add(Me.wLblInfoPlatformTitle)
+        Me.wPnlInfoPlatform.Dock = System.Windows.Forms.DockStyle.Top
+        Me.wPnlInfoPlatform.Location = New System.Drawing.Point(0, 100)
+        Me.wPnlInfoPlatform.Name = "wPnlInfoPlatform"
+        Me.wPnlInfoPlatform.Size = New System.Drawing.Size(240, 20)
         '
         'wLblInfoPlatformValue
         '
@@ -110,7 +110,7 @@ Partial Class Device
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(240, 320)
         Me.Controls.Add(Me.wPnlInfoOrientation)
-        Me.Controls.Add(Me.wPnlInfoIPAddress)
+        Me.Controls.Add(Me.wPnlInfoPlatform)
         Me.Controls.Add(Me.wLblInfoTitle)
         Me.Controls.Add(Me.wBtnBack)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
@@ -119,15 +119,15 @@ Partial Class Device
         Me.Text = "BRIGHT-Support - Suggwords"
         Me.Controls.SetChildIndex(Me.wBtnBack, 0)
         Me.Controls.SetChildIndex(Me.wLblInfoTitle, 0)
-        Me.Controls.SetChildIndex(Me.wPnlInfoIPAddress, 0)
+        Me.Controls.SetChildIndex(Me.wPnlInfoPlatform, 0)
         Me.Controls.SetChildIndex(Me.wPnlInfoOrientation, 0)
-        Me.wPnlInfoIPAddress.ResumeLayout(False)
+        Me.wPnlInfoPlatform.ResumeLayout(False)
         Me.wPnlInfoOrientation.ResumeLayout(False)
         Me.ResumeLayout(False)
 
     End Sub
     Friend WithEvents wBtnBack As System.Windows.Forms.Button
-    Friend WithEvents wPnlInfoIPAddress As System.Windows.Forms.Panel
+    Friend WithEvents wPnlInfoPlatform As System.Windows.Forms.Panel
     Friend WithEvents wLblInfoPlatformValue As System.Windows.Forms.Label
     Friend WithEvents wLblInfoPlatformTitle As System.Windows.Forms.Label
     Friend WithEvents wLblInfoTitle As System.Windows.Forms.Label

@@ -46,9 +46,9 @@ Public Class TaskMgr
             Else
 
                 ' The cast holds because mUpdateProcesses adds only ProcessInfo items to the list.
-                Dim Lprocess As CFScript.PInvoke.ProcessInfo = DirectCast(Me.wLstProcesses.SelectedItem, CFScript.PInvoke.ProcessInfo)
+                Dim lProcess As CFScript.PInvoke.ProcessInfo = DirectCast(Me.wLstProcesses.SelectedItem, CFScript.PInvoke.ProcessInfo)
 
-                Lprocess.Kill()
+                lProcess.Kill()
 
                 MsgBox("Process is closed", MsgBoxStyle.Information, "Ok")
 
@@ -84,9 +84,9 @@ Public Class TaskMgr
 
             Me.wLstProcesses.Items.Clear()
 
-            For Each LProcess As CFScript.PInvoke.ProcessInfo In CFScript.PInvoke.ProcessCE.GetProcesses
+            For Each lProcess As CFScript.PInvoke.ProcessInfo In CFScript.PInvoke.ProcessCE.GetProcesses
 
-                Me.wLstProcesses.Items.Add(LProcess)
+                Me.wLstProcesses.Items.Add(lProcess)
 
             Next
 
