@@ -73,14 +73,14 @@ Public Class Menu
             End If
             Dim vAs As System.Reflection.Assembly = System.Reflection.Assembly.LoadFrom(vAppName)
             Dim vAttTypeName As String = "System.Reflection.AssemblyInformationalVersionAttribute"
-            Dim vAttributes = vAs.GetCustomAttributes(True).Select(Function(q) DirectCast(q, Attribute)).Where(Function(q) q.GetType().FullName = vAttTypeName).Select(Function(q) q).ToList()
+            Dim vAttributes = vAs.GetCustomAttributes(True).Where(Function(q) q.GetType().FullName = vAttTypeName).ToList()
             ' If the attribute is absent the title stays unchanged, and any exception in loading
             ' or reflection appends "(v.unknown)" instead.
             If (vAttributes.Count > 0) Then
                 Dim vAtt As Object = vAttributes.First()
                 Dim vProp = vAtt.GetType().GetProperty("InformationalVersion")
                 With Me.wLblTitle
-                    .Text += " (v." + DirectCast(vProp.GetValue(vAttributes.First(), Nothing), String) + ")"
+                    .Text += " (v." + DirectCast(vProp.GetValue(vAtt, Nothing), String) + ")"
                 End With
             End If
         Catch ex As Exception

@@ -65,8 +65,8 @@ Partial Public Class Network
         ' The button for the driver already set is disabled and the other is enabled, and ToLower
         ' makes the check case-insensitive. For example, "RNDIS" in the registry leaves Serial
         ' enabled and RNDIS disabled. "Failed" leaves both enabled.
-        wBtnInfoUsbSerial.Enabled = (If(lUSBDriver = "serial_class", 0, 1) <> 0)
-        wBtnInfoUsbRndis.Enabled = (If(lUSBDriver = "rndis", 0, 1) <> 0)
+        wBtnInfoUsbSerial.Enabled = lUSBDriver <> "serial_class"
+        wBtnInfoUsbRndis.Enabled = lUSBDriver <> "rndis"
     End Sub
 
     Private Function mGetHostname() As String
@@ -94,7 +94,7 @@ Partial Public Class Network
             lHostIp = lGetHostEntry.AddressList
             lIPAddress = ""
             For Each HostIP As IPAddress In lHostIp
-                lIPAddress = lIPAddress & HostIP.ToString() & Chr(13) + Chr(10)
+                lIPAddress = lIPAddress & HostIP.ToString() & vbCrLf
             Next
         Catch iException As Exception
             lIPAddress = "Failed"

@@ -1,5 +1,4 @@
 Imports System.Runtime.InteropServices
-Imports SelvoTra.NForms
 Namespace NForms
 ''' <summary>
 ''' Form that warm-boots the device, either from its button after the user confirms or straight from
