@@ -1,7 +1,7 @@
 Imports System.Net
 
 ''' <summary>
-''' Job 10: the Browser screen and its certificate policy.
+''' The Browser screen and its certificate policy.
 ''' </summary>
 Public Class BrowserTests
     Inherits ProgramTests

@@ -1,7 +1,7 @@
 Imports Microsoft.WindowsCE.Forms
 
 ''' <summary>
-''' Job 9: the Device screen.
+''' The Device screen.
 ''' </summary>
 Public Class DeviceTests
     Inherits ProgramTests

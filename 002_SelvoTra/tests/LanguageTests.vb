@@ -1,5 +1,5 @@
 ''' <summary>
-''' Job 11: the Language screen on the coredll stand-in's locale.
+''' The Language screen on the coredll stand-in's locale.
 ''' </summary>
 Public Class LanguageTests
     Inherits ProgramTests

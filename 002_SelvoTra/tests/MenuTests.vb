@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Jobs 1 to 4: the start, its arguments, the menu and Exit.
+''' The start, its arguments, the menu and Exit.
 ''' </summary>
 Public Class MenuTests
     Inherits ProgramTests

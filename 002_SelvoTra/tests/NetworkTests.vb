@@ -2,7 +2,7 @@ Imports System.Net
 Imports Microsoft.Win32
 
 ''' <summary>
-''' Job 8: the Network screen, with the USB driver of HKEY_LOCAL_MACHINE\Drivers\USB\FunctionDrivers.
+''' The Network screen, with the USB driver of HKEY_LOCAL_MACHINE\Drivers\USB\FunctionDrivers.
 ''' </summary>
 Public Class NetworkTests
     Inherits ProgramTests

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Job 7 and the /execute:warmboot argument of job 2: the Restart screen on the coredll stand-in.
+''' The Restart screen, with the /execute:warmboot argument, on the coredll stand-in.
 ''' </summary>
 Public Class RestartTests
     Inherits ProgramTests

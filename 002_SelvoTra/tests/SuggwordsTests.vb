@@ -1,7 +1,7 @@
 Imports Microsoft.Win32
 
 ''' <summary>
-''' Job 5: the Suggwords screen on HKEY_CURRENT_USER\ControlPanel\Sip.
+''' The Suggwords screen on HKEY_CURRENT_USER\ControlPanel\Sip.
 ''' </summary>
 Public Class SuggwordsTests
     Inherits ProgramTests

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Job 6: the Task manager screen on the toolhelp and coredll stand-ins.
+''' The Task manager screen on the toolhelp and coredll stand-ins.
 ''' </summary>
 Public Class TaskMgrTests
     Inherits ProgramTests
