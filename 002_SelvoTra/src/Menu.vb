@@ -71,9 +71,9 @@ Public Class Menu
             If vAppName.EndsWith(".vshost.exe") Then
                 vAppName = vAppName.Substring(0, vAppName.Length - ".vshost.exe".Length) + ".exe"
             End If
-            Dim vAs As System.Reflection.Assembly = System.Reflection.Assembly.LoadFrom(vAppName)
+            Dim vAssembly As System.Reflection.Assembly = System.Reflection.Assembly.LoadFrom(vAppName)
             Dim vAttTypeName As String = "System.Reflection.AssemblyInformationalVersionAttribute"
-            Dim vAttributes = vAs.GetCustomAttributes(True).Where(Function(q) q.GetType().FullName = vAttTypeName).ToList()
+            Dim vAttributes = vAssembly.GetCustomAttributes(True).Where(Function(q) q.GetType().FullName = vAttTypeName).ToList()
             ' If the attribute is absent the title stays unchanged, and any exception in loading
             ' or reflection appends "(v.unknown)" instead.
             If (vAttributes.Count > 0) Then
